@@ -7,7 +7,7 @@ Public Class Frm_service
 
     <DllImport("kernel32.dll", EntryPoint:="SetProcessWorkingSetSize", ExactSpelling:=True, CharSet:=CharSet.Ansi, SetLastError:=True)> _
     Public Shared Function SetProcessWorkingSetSize(ByVal process As IntPtr, _
-        ByVal minimumWorkingSetSize As Integer, ByVal maximumWorkingSetSize As Integer) As Integer
+        ByVal minimumWorkingSetSize As IntPtr, ByVal maximumWorkingSetSize As IntPtr) As Integer
     End Function
 
     Public Sub FlushMemory(ByVal executavel As String)
